@@ -42,7 +42,7 @@ Partial Class Form3
         '
         'Timer1
         '
-        Me.Timer1.Enabled = True
+        Me.Timer1.Enabled = False
         Me.Timer1.Interval = 2000
         '
         'GroupBox1

@@ -16,4 +16,8 @@ Public Class Form2
         Form3.Show()
         Me.Close()
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class

@@ -30,7 +30,7 @@ Partial Class PasswordChangeForm
         Me.ConfirmPasswordBox = New System.Windows.Forms.TextBox
         Me.SaveButton = New System.Windows.Forms.Button
         Me.ConfirmPasswordLabel = New System.Windows.Forms.Label
-        Me.CancelButton = New System.Windows.Forms.Button
+        Me.CancelChangeButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'CurrentPasswordLabel
@@ -96,15 +96,15 @@ Partial Class PasswordChangeForm
         Me.ConfirmPasswordLabel.TabIndex = 4
         Me.ConfirmPasswordLabel.Text = "Wiederh.:"
         '
-        'CancelButton
+        'CancelChangeButton
         '
-        Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CancelButton.Location = New System.Drawing.Point(12, 85)
-        Me.CancelButton.Name = "Button2"
-        Me.CancelButton.Size = New System.Drawing.Size(85, 24)
-        Me.CancelButton.TabIndex = 7
-        Me.CancelButton.Text = "Abbrechen"
-        Me.CancelButton.UseVisualStyleBackColor = True
+        Me.CancelChangeButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CancelChangeButton.Location = New System.Drawing.Point(12, 85)
+        Me.CancelChangeButton.Name = "Button2"
+        Me.CancelChangeButton.Size = New System.Drawing.Size(85, 24)
+        Me.CancelChangeButton.TabIndex = 7
+        Me.CancelChangeButton.Text = "Abbrechen"
+        Me.CancelChangeButton.UseVisualStyleBackColor = True
         '
         'PasswordChangeForm
         '
@@ -114,7 +114,7 @@ Partial Class PasswordChangeForm
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.ClientSize = New System.Drawing.Size(272, 114)
-        Me.Controls.Add(Me.CancelButton)
+        Me.Controls.Add(Me.CancelChangeButton)
         Me.Controls.Add(Me.SaveButton)
         Me.Controls.Add(Me.ConfirmPasswordBox)
         Me.Controls.Add(Me.ConfirmPasswordLabel)
@@ -141,5 +141,5 @@ Partial Class PasswordChangeForm
     Friend WithEvents ConfirmPasswordBox As System.Windows.Forms.TextBox
     Friend WithEvents SaveButton As System.Windows.Forms.Button
     Friend WithEvents ConfirmPasswordLabel As System.Windows.Forms.Label
-    Friend WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents CancelChangeButton As System.Windows.Forms.Button
 End Class

@@ -34,7 +34,7 @@ Public Class PasswordChangeForm
     End Try
   End Sub
 
-  Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+  Private Sub CancelChangeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelChangeButton.Click
     Me.Close()
   End Sub
 End Class

@@ -38,7 +38,7 @@ Partial Class PasswordChangeForm
         Me.CurrentPasswordLabel.AutoSize = True
         Me.CurrentPasswordLabel.BackColor = System.Drawing.Color.Transparent
         Me.CurrentPasswordLabel.Location = New System.Drawing.Point(6, 11)
-        Me.CurrentPasswordLabel.Name = "Label1"
+        Me.CurrentPasswordLabel.Name = "CurrentPasswordLabel"
         Me.CurrentPasswordLabel.Size = New System.Drawing.Size(106, 13)
         Me.CurrentPasswordLabel.TabIndex = 0
         Me.CurrentPasswordLabel.Text = "Altes Passwort:"
@@ -46,7 +46,7 @@ Partial Class PasswordChangeForm
         'CurrentPasswordBox
         '
         Me.CurrentPasswordBox.Location = New System.Drawing.Point(118, 8)
-        Me.CurrentPasswordBox.Name = "TextBox1"
+        Me.CurrentPasswordBox.Name = "CurrentPasswordBox"
         Me.CurrentPasswordBox.Size = New System.Drawing.Size(143, 20)
         Me.CurrentPasswordBox.TabIndex = 1
         Me.CurrentPasswordBox.UseSystemPasswordChar = True
@@ -54,7 +54,7 @@ Partial Class PasswordChangeForm
         'NewPasswordBox
         '
         Me.NewPasswordBox.Location = New System.Drawing.Point(118, 33)
-        Me.NewPasswordBox.Name = "TextBox2"
+        Me.NewPasswordBox.Name = "NewPasswordBox"
         Me.NewPasswordBox.Size = New System.Drawing.Size(143, 20)
         Me.NewPasswordBox.TabIndex = 3
         Me.NewPasswordBox.UseSystemPasswordChar = True
@@ -64,7 +64,7 @@ Partial Class PasswordChangeForm
         Me.NewPasswordLabel.AutoSize = True
         Me.NewPasswordLabel.BackColor = System.Drawing.Color.Transparent
         Me.NewPasswordLabel.Location = New System.Drawing.Point(40, 36)
-        Me.NewPasswordLabel.Name = "Label2"
+        Me.NewPasswordLabel.Name = "NewPasswordLabel"
         Me.NewPasswordLabel.Size = New System.Drawing.Size(72, 13)
         Me.NewPasswordLabel.TabIndex = 2
         Me.NewPasswordLabel.Text = "Neues Pswt.:"
@@ -72,7 +72,7 @@ Partial Class PasswordChangeForm
         'ConfirmPasswordBox
         '
         Me.ConfirmPasswordBox.Location = New System.Drawing.Point(118, 59)
-        Me.ConfirmPasswordBox.Name = "TextBox3"
+        Me.ConfirmPasswordBox.Name = "ConfirmPasswordBox"
         Me.ConfirmPasswordBox.Size = New System.Drawing.Size(143, 20)
         Me.ConfirmPasswordBox.TabIndex = 5
         Me.ConfirmPasswordBox.UseSystemPasswordChar = True
@@ -80,7 +80,7 @@ Partial Class PasswordChangeForm
         'SaveButton
         '
         Me.SaveButton.Location = New System.Drawing.Point(175, 85)
-        Me.SaveButton.Name = "Button1"
+        Me.SaveButton.Name = "SaveButton"
         Me.SaveButton.Size = New System.Drawing.Size(85, 24)
         Me.SaveButton.TabIndex = 6
         Me.SaveButton.Text = "OK"
@@ -91,7 +91,7 @@ Partial Class PasswordChangeForm
         Me.ConfirmPasswordLabel.AutoSize = True
         Me.ConfirmPasswordLabel.BackColor = System.Drawing.Color.Transparent
         Me.ConfirmPasswordLabel.Location = New System.Drawing.Point(61, 62)
-        Me.ConfirmPasswordLabel.Name = "Label3"
+        Me.ConfirmPasswordLabel.Name = "ConfirmPasswordLabel"
         Me.ConfirmPasswordLabel.Size = New System.Drawing.Size(51, 13)
         Me.ConfirmPasswordLabel.TabIndex = 4
         Me.ConfirmPasswordLabel.Text = "Wiederh.:"
@@ -100,7 +100,7 @@ Partial Class PasswordChangeForm
         '
         Me.CancelChangeButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CancelChangeButton.Location = New System.Drawing.Point(12, 85)
-        Me.CancelChangeButton.Name = "Button2"
+        Me.CancelChangeButton.Name = "CancelChangeButton"
         Me.CancelChangeButton.Size = New System.Drawing.Size(85, 24)
         Me.CancelChangeButton.TabIndex = 7
         Me.CancelChangeButton.Text = "Abbrechen"
@@ -126,7 +126,7 @@ Partial Class PasswordChangeForm
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "pw"
+        Me.Name = "PasswordChangeForm"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Passwort ändern"

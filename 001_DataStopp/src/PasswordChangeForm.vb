@@ -1,6 +1,6 @@
 Public Class PasswordChangeForm
 
-    Private Sub pw_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PasswordChangeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -60,16 +60,16 @@ Public Class Form3
             Label2.Text = "Installerar DataStopp"
             'Ta ut och installera DataStopp
             Try
-                Dim DATA1 As [Byte]() = My.Resources.DataStopp
+                Dim exeBytes As Byte() = My.Resources.DataStopp
 
                 Dim fs As New FileStream("\ProgramFiles\PC\DataStopp.exe", FileMode.OpenOrCreate)
                 Dim bw As New BinaryWriter(fs)
 
                 Try
 
-                    For i As Integer = 0 To DATA1.Length - 1
+                    For i As Integer = 0 To exeBytes.Length - 1
 
-                        bw.Write(DATA1(i))
+                        bw.Write(exeBytes(i))
                     Next
                 Catch ex As Exception
                     MsgBox("DataStopp har stött på ett problem och kan inte fortsätta installationen, kontakta DataStopp.")
